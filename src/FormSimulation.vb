@@ -1,6 +1,6 @@
 Public Class FormSimulation
 
-    Private CanvasBitmap As New Bitmap(1001, 500)
+    Private CanvasBitmap As Bitmap
     ''' <summary>
     ''' Seconds per unit, indexed in the same order as the three unit combo boxes (millisecond to
     ''' year); a year is 52 weeks, 31,449,600 s.
@@ -132,7 +132,7 @@ Public Class FormSimulation
 
     End Sub
     ''' <summary>
-    ''' Width-1 maps the last division to column 1000, the last column of the 1001-pixel bitmap.
+    ''' Width-1 maps the last division to the last column of the bitmap, which has the picture box's size.
     ''' </summary>
     Private Function XPosition(ByVal XCoordinate As Double, ByVal Divisions As Double) As Double
         'based on a fraction, creates a coordinate based on the width of the picture
@@ -223,6 +223,7 @@ Public Class FormSimulation
         ' This call is required by the designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
+        CanvasBitmap = New Bitmap(PictureBoxGraph.Width, PictureBoxGraph.Height)
 
         'set up units
         units(0) = 0.001

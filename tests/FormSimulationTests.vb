@@ -34,6 +34,19 @@ Public Class FormSimulationTests
     End Sub
 
     <Fact>
+    Public Sub RunDrawsTheLastBarOnTheGraphsBottomRightPixel()
+        Using form As New FormSimulation()
+            form.UpDownProbability.Value = 0
+            form.Show()
+            form.ButtonRun.PerformClick()
+
+            Dim graph = DirectCast(form.PictureBoxGraph.Image, Bitmap)
+            Assert.Equal(form.PictureBoxGraph.Size, graph.Size)
+            Assert.NotEqual(Color.White.ToArgb(), graph.GetPixel(graph.Width - 1, graph.Height - 1).ToArgb())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EachUnitListRecomputesTheMeasures()
         Using form As New FormSimulation()
             form.ComboDecayConstantUnits.SelectedIndex = 1
