@@ -188,15 +188,15 @@ Public Class FormSimulation
         g = g.FromImage(CanvasBitmap)
         g.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
 
-        'select the top of the graph, then the bottom, to draw the vertical line
-        TopPoint.X = CInt(X)
-        ' YPosition of 0 is the baseline, so each bar runs up from the baseline to Y.
-        TopPoint.Y = CInt(YPosition(0, StartingDice))
+        'select the bottom of the graph, then the top, to draw the vertical line
         BottomPoint.X = CInt(X)
-        BottomPoint.Y = CInt(Y)
+        ' YPosition of 0 is the baseline, so each bar runs up from the baseline to Y.
+        BottomPoint.Y = CInt(YPosition(0, StartingDice))
+        TopPoint.X = CInt(X)
+        TopPoint.Y = CInt(Y)
 
         'draw the line
-        g.DrawLine(ChosenPen, TopPoint, BottomPoint)
+        g.DrawLine(ChosenPen, BottomPoint, TopPoint)
 
         'update the picture
         PictureBoxGraph.Image = CanvasBitmap
