@@ -207,7 +207,6 @@ Public Class FormSimulation
     Private Sub ClearCanvas()
 
         'deletes the content of the graph
-        Dim BottomPoint, TopPoint As New Point
         Dim g As Graphics
 
         g = g.FromImage(CanvasBitmap)
