@@ -185,7 +185,7 @@ Public Class FormSimulation
         Dim BottomPoint, TopPoint As New Point
         Dim g As Graphics
 
-        g = g.FromImage(CanvasBitmap)
+        g = Graphics.FromImage(CanvasBitmap)
         g.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
 
         'select the bottom of the graph, then the top, to draw the vertical line
@@ -209,7 +209,7 @@ Public Class FormSimulation
         'deletes the content of the graph
         Dim g As Graphics
 
-        g = g.FromImage(CanvasBitmap)
+        g = Graphics.FromImage(CanvasBitmap)
         g.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
         g.Clear(PictureBoxGraph.BackColor)
         PictureBoxGraph.Image = CanvasBitmap
